@@ -155,6 +155,7 @@ Public Class TdsServer
                 Next
                 Dim reader As SqliteDataReader = command.ExecuteReader()
                 Dim count As Integer = 0
+                ' DONE's current command: &HC1 SELECT, &HC3 INSERT, &HC4 DELETE, &HC5 UPDATE; a SELECT's count is its rows
                 Dim verb As Integer = Array.IndexOf(New String() {"SELECT", "", "INSERT", "DELETE", "UPDATE"}, statement.Value.Trim().Split()(0).ToUpperInvariant())
                 If reader.FieldCount > 0 Then
                     count = WriteResults(reader, reply)
