@@ -3,6 +3,11 @@
 ' Usage: mono SalonExample.exe FIRSTNAME LASTNAME SERVICE PRICE
 Module Program
     Sub Main(ByVal args As String())
+        If args.Length < 4 Then
+            Console.Error.WriteLine("Usage: mono SalonExample.exe FIRSTNAME LASTNAME SERVICE PRICE")
+            Environment.ExitCode = 1
+            Return
+        End If
         Dim today As String = Date.Today.ToString("yyyy-MM-dd")
         Dim customers As New TouchSalonSystemDataSetTableAdapters.tblCustomerInfoTableAdapter()
         Dim salon As New TouchSalonSystemDataSet()

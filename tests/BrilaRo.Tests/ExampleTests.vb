@@ -1,0 +1,10 @@
+Public Class ExampleTests
+    Inherits StandInTest
+
+    <Fact>
+    Public Sub ExampleWithoutAPriceStoresNoCustomer()
+        SalonExample.Program.Main({"Ana", "Cruz", "Haircut"})
+
+        Assert.Equal(0, New TouchSalonSystemDataSetTableAdapters.tblCustomerInfoTableAdapter().GetData().Count)
+    End Sub
+End Class
