@@ -7,18 +7,15 @@
 Public Class TouchSalonSystemServiceBilling
     Inherits Global.System.Data.DataSet
     
-    Private tabletblServiceBilling As tblServiceBillingDataTable
-    
     Public Sub New()
         MyBase.New
         Me.DataSetName = "TouchSalonSystemServiceBilling"
-        Me.tabletblServiceBilling = New tblServiceBillingDataTable()
-        MyBase.Tables.Add(Me.tabletblServiceBilling)
+        MyBase.Tables.Add(New tblServiceBillingDataTable())
     End Sub
     
     Public ReadOnly Property tblServiceBilling() As tblServiceBillingDataTable
         Get
-            Return Me.tabletblServiceBilling
+            Return CType(MyBase.Tables("tblServiceBilling"),tblServiceBillingDataTable)
         End Get
     End Property
     

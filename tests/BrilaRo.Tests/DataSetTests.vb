@@ -28,5 +28,6 @@ Public Class DataSetTests
         Assert.Equal(-1, bill("ID"))
         Assert.Equal(-2, secondBill("ID"))
         Assert.Throws(Of ReadOnlyException)(Sub() bill("ID") = 5)
+        Assert.Equal(2, CType(billing.GetChanges(), TouchSalonSystemServiceBilling).tblServiceBilling.Rows.Count)
     End Sub
 End Class
