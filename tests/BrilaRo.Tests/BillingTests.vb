@@ -1,5 +1,3 @@
-Imports BrilaRo.TouchSalonSystemServiceBillingTableAdapters
-
 Public Class BillingTests
     Inherits StandInTest
 

@@ -1,5 +1,3 @@
-Imports BrilaRo.TouchSalonSystemDataSetTableAdapters
-
 Public Class CustomerTests
     Inherits StandInTest
 

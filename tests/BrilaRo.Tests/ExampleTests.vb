@@ -5,6 +5,6 @@ Public Class ExampleTests
     Public Sub ExampleWithoutAPriceStoresNoCustomer()
         SalonExample.Program.Main({"Ana", "Cruz", "Haircut"})
 
-        Assert.Equal(0, New TouchSalonSystemDataSetTableAdapters.tblCustomerInfoTableAdapter().GetData().Count)
+        Assert.Equal(0, New tblCustomerInfoTableAdapter().GetData().Count)
     End Sub
 End Class
